@@ -12,7 +12,7 @@ Public Class EndianConverterForm
         Numera_Label()
     End Sub
 
-    Private Sub TextBoxNome_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBoxNome_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxNome.KeyPress
         ' This allows at most 5 letters; backspace is always accepted.
         If TextBoxNome.TextLength < 5 Or e.KeyChar = ChrW(8) Then
             Dim bTa As Int16 = Asc(e.KeyChar)
@@ -29,7 +29,7 @@ Public Class EndianConverterForm
             e.KeyChar = Nothing
         End If
     End Sub
-    Private Sub TextBoxCognome_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBoxCognome_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxCognome.KeyPress
         If TextBoxCognome.TextLength < 5 Or e.KeyChar = ChrW(8) Then
             Dim bTa As Int16 = Asc(e.KeyChar)
             If bTa < 65 And bTa <> 24 And bTa <> 8 Then
@@ -45,7 +45,7 @@ Public Class EndianConverterForm
         End If
     End Sub
 
-    Private Sub TextBoxEtà_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBoxEtà_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxEtà.KeyPress
             Dim bTa As Int16 = Asc(e.KeyChar)
             If bTa < 48 And bTa <> 24 And bTa <> 8 Then
                 bTa = 0
@@ -58,7 +58,7 @@ Public Class EndianConverterForm
         End If
         e.KeyChar = Chr(bTa)
     End Sub
-    Private Sub TextBoxNumero_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBoxNumero_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxNumero.KeyPress
         Dim bTa As Int16 = Asc(e.KeyChar)
         If bTa < 48 And bTa <> 24 And bTa <> 8 Then
             bTa = 0

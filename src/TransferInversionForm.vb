@@ -11,7 +11,7 @@ Public Class TransferInversionForm
         ButtonInv.Enabled = False
         Numera_Label()
     End Sub
-    Private Sub TextBoxNome_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBoxNome_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxNome.KeyPress
         Dim InpP As Int16
         ' Five letters each, plus a space, keep the name part within CharBuffer(0) to
         ' CharBuffer(11), the first three words.
@@ -27,7 +27,7 @@ Public Class TransferInversionForm
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub TextBoxCognome_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBoxCognome_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxCognome.KeyPress
         Dim InpP As Int16
         If TextBoxCognome.TextLength < 5 Then
             InpP = Asc(e.KeyChar)
@@ -39,7 +39,7 @@ Public Class TransferInversionForm
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub TextBoxEtà_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBoxEtà_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxEtà.KeyPress
         Dim InpP As Int16 = Asc(e.KeyChar)
         If InpP < 48 And InpP <> 24 And InpP <> 8 Then InpP = 0
         If InpP > 57 Then InpP = 0
@@ -47,7 +47,7 @@ Public Class TransferInversionForm
         If e.KeyChar = "0" And TextBoxEtà.TextLength = 0 Then InpP = 0
         e.KeyChar = Chr(InpP)
     End Sub
-    Private Sub TextBoxNumero_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBoxNumero_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxNumero.KeyPress
         Dim InpP As Int16 = Asc(e.KeyChar)
         If InpP < 48 And InpP <> 24 And InpP <> 8 Then InpP = 0
         If InpP > 57 Then InpP = 0

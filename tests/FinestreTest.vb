@@ -128,6 +128,27 @@ Public Class FinestreTest
         Next
     End Sub
 
+    ''' <summary>Raises KeyPress on the box itself and returns the key that the form lets through.</summary>
+    Private Shared Function Premi(f As Form, nome As String, tasto As Char) As Char
+        Dim e As New KeyPressEventArgs(tasto)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Casella(f, nome), {e})
+        Return e.KeyChar
+    End Function
+
+    <Fact>
+    Public Sub IFiltriDeiTastiTengonoSoloLettereECifre()
+        For Each f As Form In {Apri(Of BigEndianForm)(Function(p) p.BigLittle), Apri(Of EndianConverterForm2)(Function(p) p.Trasf),
+                               Apri(Of TransferInversionForm)(Function(p) p.TraInv), Apri(Of EndianConverterForm)(Function(p) p.Sol)}
+            Assert.Equal("a"c, Premi(f, "TextBoxNome", "a"c))
+            Assert.Equal(ChrW(0), Premi(f, "TextBoxNome", "1"c))
+            Casella(f, "TextBoxCognome").Text = "Rossi"
+            Assert.Equal(ChrW(0), Premi(f, "TextBoxCognome", "x"c))
+            Assert.Equal("3"c, Premi(f, "TextBoxEtà", "3"c))
+            Assert.Equal(ChrW(0), Premi(f, "TextBoxEtà", "a"c))
+            Assert.Equal(ChrW(0), Premi(f, "TextBoxNumero", "0"c))
+        Next
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Close()
