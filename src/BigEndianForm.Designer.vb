@@ -156,6 +156,7 @@ Partial Class BigEndianForm
         'TextBoxEtà
         '
         Me.TextBoxEtà.Location = New System.Drawing.Point(141, 97)
+        Me.TextBoxEtà.MaxLength = 9
         Me.TextBoxEtà.Name = "TextBoxEtà"
         Me.TextBoxEtà.Size = New System.Drawing.Size(116, 20)
         Me.TextBoxEtà.TabIndex = 6
@@ -163,6 +164,7 @@ Partial Class BigEndianForm
         'TextBoxNumero
         '
         Me.TextBoxNumero.Location = New System.Drawing.Point(141, 126)
+        Me.TextBoxNumero.MaxLength = 9
         Me.TextBoxNumero.Name = "TextBoxNumero"
         Me.TextBoxNumero.Size = New System.Drawing.Size(116, 20)
         Me.TextBoxNumero.TabIndex = 7

@@ -677,6 +677,7 @@ Partial Class EndianConverterForm
         'TextBoxNumero
         '
         Me.TextBoxNumero.Location = New System.Drawing.Point(137, 126)
+        Me.TextBoxNumero.MaxLength = 9
         Me.TextBoxNumero.Name = "TextBoxNumero"
         Me.TextBoxNumero.Size = New System.Drawing.Size(116, 20)
         Me.TextBoxNumero.TabIndex = 64
@@ -691,6 +692,7 @@ Partial Class EndianConverterForm
         'TextBoxEtà
         '
         Me.TextBoxEtà.Location = New System.Drawing.Point(137, 97)
+        Me.TextBoxEtà.MaxLength = 9
         Me.TextBoxEtà.Name = "TextBoxEtà"
         Me.TextBoxEtà.Size = New System.Drawing.Size(116, 20)
         Me.TextBoxEtà.TabIndex = 63

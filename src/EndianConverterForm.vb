@@ -136,8 +136,8 @@ Public Class EndianConverterForm
     Private Sub CalcolaEtà()
         'Trasformazione numero intero Età in binario
         Dim Ec As Integer, u As Integer, Bit(4, 8) As Integer
-        ' The text is converted implicitly, so a value beyond the Integer range throws here. The
-        ' digit boxes set no length limit.
+        ' The text is converted implicitly. The digit boxes take at most 9 digits, so the value
+        ' stays inside the Integer range.
         Ec = (TextBoxEtà.Text)
         ' The loop splits the value into four bytes, lowest byte first: Bit(W, u) is bit u of byte
         ' W. Only indices 0 to 3 and 0 to 7 are used.

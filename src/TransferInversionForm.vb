@@ -24,7 +24,7 @@ Public Class TransferInversionForm
             If InpP > 122 Then InpP = 0
             e.KeyChar = Chr(InpP)
         Else
-            e.KeyChar = Chr(0)
+            If Asc(e.KeyChar) <> 24 And Asc(e.KeyChar) <> 8 Then e.KeyChar = Chr(0)
         End If
     End Sub
     Private Sub TextBoxCognome_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxCognome.KeyPress
@@ -36,7 +36,7 @@ Public Class TransferInversionForm
             If InpP > 122 Then InpP = 0
             e.KeyChar = Chr(InpP)
         Else
-            e.KeyChar = Chr(0)
+            If Asc(e.KeyChar) <> 24 And Asc(e.KeyChar) <> 8 Then e.KeyChar = Chr(0)
         End If
     End Sub
     Private Sub TextBoxEtà_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxEtà.KeyPress
@@ -81,7 +81,7 @@ Public Class TransferInversionForm
     End Sub
     Private Sub CalcolaEtà()
         Dim TempBit(4, 8) As Integer
-        ' Text beyond the Integer range makes CInt throw.
+        ' The box takes at most 9 digits, so CInt stays inside the Integer range.
         Dim TempInt As Integer = CInt(TextBoxEtà.Text)
         For I = 0 To 3
             For J = 0 To 7

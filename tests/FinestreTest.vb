@@ -135,6 +135,14 @@ Public Class FinestreTest
         Return e.KeyChar
     End Function
 
+    ''' <summary>Types the text into the box one WM_CHAR at a time, as the keyboard does.</summary>
+    Private Shared Sub Digita(f As Form, nome As String, testo As String)
+        Dim campo = Casella(f, nome)
+        For Each c In testo
+            GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(campo, {Message.Create(campo.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
+
     <Fact>
     Public Sub IFiltriDeiTastiTengonoSoloLettereECifre()
         For Each f As Form In {Apri(Of BigEndianForm)(Function(p) p.BigLittle), Apri(Of EndianConverterForm2)(Function(p) p.Trasf),
@@ -143,9 +151,14 @@ Public Class FinestreTest
             Assert.Equal(ChrW(0), Premi(f, "TextBoxNome", "1"c))
             Casella(f, "TextBoxCognome").Text = "Rossi"
             Assert.Equal(ChrW(0), Premi(f, "TextBoxCognome", "x"c))
+            Assert.Equal(ChrW(8), Premi(f, "TextBoxCognome", ChrW(8)))
             Assert.Equal("3"c, Premi(f, "TextBoxEtà", "3"c))
             Assert.Equal(ChrW(0), Premi(f, "TextBoxEtà", "a"c))
             Assert.Equal(ChrW(0), Premi(f, "TextBoxNumero", "0"c))
+            ' Past 9 digits the value would leave the Integer range.
+            Digita(f, "TextBoxEtà", "99999999999")
+            Digita(f, "TextBoxNumero", "99999999999")
+            Assert.Equal("999999999|999999999", Casella(f, "TextBoxEtà").Text & "|" & Casella(f, "TextBoxNumero").Text)
         Next
     End Sub
 
