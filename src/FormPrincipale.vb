@@ -9,7 +9,7 @@ Public Class FormPrincipale
     End Sub
 
     Private Sub Trasf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Trasf.Click
-        EndianConverterForm2.Show()
+        TransferForm.Show()
     End Sub
 
     Private Sub TraInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TraInv.Click

@@ -54,7 +54,7 @@ Public Class FinestreTest
 
     <Fact>
     Public Sub TrasferimentoCopiaByteAByte()
-        Dim f = Apri(Of EndianConverterForm2)(Function(p) p.Trasf)
+        Dim f = Apri(Of TransferForm)(Function(p) p.Trasf)
         Compila(f, "Anna", "Rossi", "300", "260")
         f.ButtonBigEndian.PerformClick()
         Assert.Equal(Caratteri & "|0|0|1|44|0|0|1|4", Celle(f, "B", 0, 19))
@@ -107,7 +107,7 @@ Public Class FinestreTest
         Assert.Equal("Nome non inserito", Messaggio(big.Start))
         Assert.Equal("Start!", big.Start.Text)
 
-        Dim trasf = Apri(Of EndianConverterForm2)(Function(p) p.Trasf)
+        Dim trasf = Apri(Of TransferForm)(Function(p) p.Trasf)
         Compila(trasf, "Anna", "", "300", "260")
         Assert.Equal("Cognome non inserito", Messaggio(trasf.ButtonBigEndian))
         Assert.False(trasf.ButtonTrasf.Enabled)
@@ -145,7 +145,7 @@ Public Class FinestreTest
 
     <Fact>
     Public Sub IFiltriDeiTastiTengonoSoloLettereECifre()
-        For Each f As Form In {Apri(Of BigEndianForm)(Function(p) p.BigLittle), Apri(Of EndianConverterForm2)(Function(p) p.Trasf),
+        For Each f As Form In {Apri(Of BigEndianForm)(Function(p) p.BigLittle), Apri(Of TransferForm)(Function(p) p.Trasf),
                                Apri(Of TransferInversionForm)(Function(p) p.TraInv), Apri(Of EndianConverterForm)(Function(p) p.Sol)}
             Assert.Equal("a"c, Premi(f, "TextBoxNome", "a"c))
             Assert.Equal(ChrW(0), Premi(f, "TextBoxNome", "1"c))

@@ -1,4 +1,4 @@
-Public Class EndianConverterForm2
+Public Class TransferForm
     Private Sub T_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBoxNome.Text = Nothing
         TextBoxCognome.Text = Nothing

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class EndianConverterForm2
+Partial Class TransferForm
     Inherits System.Windows.Forms.Form
 
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
@@ -22,7 +22,7 @@ Partial Class EndianConverterForm2
     'Non modificarla nell'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(EndianConverterForm2))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(TransferForm))
         Me.ButtonBigEndian = New System.Windows.Forms.Button()
         Me.ButtonTrasf = New System.Windows.Forms.Button()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
@@ -784,7 +784,7 @@ Partial Class EndianConverterForm2
         Me.Label2.TabIndex = 59
         Me.Label2.Text = "Parola a 32 bit"
         '
-        'EndianConverterForm2
+        'TransferForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -817,7 +817,7 @@ Partial Class EndianConverterForm2
         Me.Controls.Add(Me.ButtonBigEndian)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
-        Me.Name = "EndianConverterForm2"
+        Me.Name = "TransferForm"
         Me.Text = "Trasferimento da Big-endian a Little-endian"
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.TableLayoutPanel1.PerformLayout()
