@@ -1,7 +1,7 @@
 Public Class BigEndianForm
     Dim inserito As Boolean = False
 
-    Private Sub BL_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub BigEndianForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         TextBoxNome.Text = Nothing
         TextBoxCognome.Text = Nothing
         TextBoxEtà.Text = Nothing

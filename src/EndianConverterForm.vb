@@ -1,6 +1,6 @@
 Public Class EndianConverterForm
 
-    Private Sub S_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub EndianConverterForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'Inizializzazione
         TextBoxNome.Text = Nothing
         TextBoxCognome.Text = Nothing

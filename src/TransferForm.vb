@@ -1,5 +1,5 @@
 Public Class TransferForm
-    Private Sub T_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TransferForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBoxNome.Text = Nothing
         TextBoxCognome.Text = Nothing
         TextBoxEtà.Text = Nothing

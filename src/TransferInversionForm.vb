@@ -3,7 +3,7 @@
 ''' addresses fall from left to right in each row.
 ''' </summary>
 Public Class TransferInversionForm
-    Private Sub TI_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TransferInversionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBoxNome.Text = vbNullString
         TextBoxCognome.Text = vbNullString
         TextBoxEtà.Text = vbNullString
