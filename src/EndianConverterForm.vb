@@ -15,60 +15,60 @@ Public Class EndianConverterForm
     Private Sub TextBoxNome_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxNome.KeyPress
         ' This allows at most 5 letters; backspace is always accepted.
         If TextBoxNome.TextLength < 5 Or e.KeyChar = ChrW(8) Then
-            Dim bTa As Int16 = Asc(e.KeyChar)
+            Dim KeyAscii As Int16 = Asc(e.KeyChar)
             ' Only A-Z, a-z, codes 8 and 24 pass. Anything else is replaced by Chr(0).
-            If bTa < 65 And bTa <> 24 And bTa <> 8 Then
-                bTa = 0
-            ElseIf bTa > 90 And bTa < 97 Then
-                bTa = 0
-            ElseIf bTa > 122 Then
-                bTa = 0
+            If KeyAscii < 65 And KeyAscii <> 24 And KeyAscii <> 8 Then
+                KeyAscii = 0
+            ElseIf KeyAscii > 90 And KeyAscii < 97 Then
+                KeyAscii = 0
+            ElseIf KeyAscii > 122 Then
+                KeyAscii = 0
             End If
-            e.KeyChar = Chr(bTa)
+            e.KeyChar = Chr(KeyAscii)
         Else
             e.KeyChar = Nothing
         End If
     End Sub
     Private Sub TextBoxCognome_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxCognome.KeyPress
         If TextBoxCognome.TextLength < 5 Or e.KeyChar = ChrW(8) Then
-            Dim bTa As Int16 = Asc(e.KeyChar)
-            If bTa < 65 And bTa <> 24 And bTa <> 8 Then
-                bTa = 0
-            ElseIf bTa > 90 And bTa < 97 Then
-                bTa = 0
-            ElseIf bTa > 122 Then
-                bTa = 0
+            Dim KeyAscii As Int16 = Asc(e.KeyChar)
+            If KeyAscii < 65 And KeyAscii <> 24 And KeyAscii <> 8 Then
+                KeyAscii = 0
+            ElseIf KeyAscii > 90 And KeyAscii < 97 Then
+                KeyAscii = 0
+            ElseIf KeyAscii > 122 Then
+                KeyAscii = 0
             End If
-            e.KeyChar = Chr(bTa)
+            e.KeyChar = Chr(KeyAscii)
         Else
             e.KeyChar = Nothing
         End If
     End Sub
 
     Private Sub TextBoxEtà_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxEtà.KeyPress
-            Dim bTa As Int16 = Asc(e.KeyChar)
-            If bTa < 48 And bTa <> 24 And bTa <> 8 Then
-                bTa = 0
-            ElseIf bTa > 57 Then
-                bTa = 0
+            Dim KeyAscii As Int16 = Asc(e.KeyChar)
+            If KeyAscii < 48 And KeyAscii <> 24 And KeyAscii <> 8 Then
+                KeyAscii = 0
+            ElseIf KeyAscii > 57 Then
+                KeyAscii = 0
             End If
         ' A leading zero is rejected, so the first digit is 1 to 9.
         If e.KeyChar = "0" And TextBoxEtà.TextLength = 0 Then
-            bTa = 0
+            KeyAscii = 0
         End If
-        e.KeyChar = Chr(bTa)
+        e.KeyChar = Chr(KeyAscii)
     End Sub
     Private Sub TextBoxNumero_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxNumero.KeyPress
-        Dim bTa As Int16 = Asc(e.KeyChar)
-        If bTa < 48 And bTa <> 24 And bTa <> 8 Then
-            bTa = 0
-        ElseIf bTa > 57 Then
-            bTa = 0
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
+        If KeyAscii < 48 And KeyAscii <> 24 And KeyAscii <> 8 Then
+            KeyAscii = 0
+        ElseIf KeyAscii > 57 Then
+            KeyAscii = 0
         End If
         If e.KeyChar = "0" And TextBoxNumero.TextLength = 0 Then
-            bTa = 0
+            KeyAscii = 0
         End If
-        e.KeyChar = Chr(bTa)
+        e.KeyChar = Chr(KeyAscii)
     End Sub
 
     Private Sub ButtonBigEndian_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBigEndian.Click

@@ -12,47 +12,47 @@ Public Class TransferInversionForm
         Numera_Label()
     End Sub
     Private Sub TextBoxNome_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxNome.KeyPress
-        Dim InpP As Int16
+        Dim KeyAscii As Int16
         ' Five letters each, plus a space, keep the name part within CharBuffer(0) to
         ' CharBuffer(11), the first three words.
         If TextBoxNome.TextLength < 5 Then
-            InpP = Asc(e.KeyChar)
+            KeyAscii = Asc(e.KeyChar)
             ' Codes 8 (backspace) and 24 pass through. Other keys outside A-Z and a-z become
             ' Chr(0).
-            If InpP < 65 And InpP <> 24 And InpP <> 8 Then InpP = 0
-            If InpP > 90 And InpP < 97 Then InpP = 0
-            If InpP > 122 Then InpP = 0
-            e.KeyChar = Chr(InpP)
+            If KeyAscii < 65 And KeyAscii <> 24 And KeyAscii <> 8 Then KeyAscii = 0
+            If KeyAscii > 90 And KeyAscii < 97 Then KeyAscii = 0
+            If KeyAscii > 122 Then KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         Else
             If Asc(e.KeyChar) <> 24 And Asc(e.KeyChar) <> 8 Then e.KeyChar = Chr(0)
         End If
     End Sub
     Private Sub TextBoxCognome_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxCognome.KeyPress
-        Dim InpP As Int16
+        Dim KeyAscii As Int16
         If TextBoxCognome.TextLength < 5 Then
-            InpP = Asc(e.KeyChar)
-            If InpP < 65 And InpP <> 24 And InpP <> 8 Then InpP = 0
-            If InpP > 90 And InpP < 97 Then InpP = 0
-            If InpP > 122 Then InpP = 0
-            e.KeyChar = Chr(InpP)
+            KeyAscii = Asc(e.KeyChar)
+            If KeyAscii < 65 And KeyAscii <> 24 And KeyAscii <> 8 Then KeyAscii = 0
+            If KeyAscii > 90 And KeyAscii < 97 Then KeyAscii = 0
+            If KeyAscii > 122 Then KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         Else
             If Asc(e.KeyChar) <> 24 And Asc(e.KeyChar) <> 8 Then e.KeyChar = Chr(0)
         End If
     End Sub
     Private Sub TextBoxEtà_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxEtà.KeyPress
-        Dim InpP As Int16 = Asc(e.KeyChar)
-        If InpP < 48 And InpP <> 24 And InpP <> 8 Then InpP = 0
-        If InpP > 57 Then InpP = 0
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
+        If KeyAscii < 48 And KeyAscii <> 24 And KeyAscii <> 8 Then KeyAscii = 0
+        If KeyAscii > 57 Then KeyAscii = 0
         ' A leading "0" is refused, so the number never starts with a zero digit.
-        If e.KeyChar = "0" And TextBoxEtà.TextLength = 0 Then InpP = 0
-        e.KeyChar = Chr(InpP)
+        If e.KeyChar = "0" And TextBoxEtà.TextLength = 0 Then KeyAscii = 0
+        e.KeyChar = Chr(KeyAscii)
     End Sub
     Private Sub TextBoxNumero_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxNumero.KeyPress
-        Dim InpP As Int16 = Asc(e.KeyChar)
-        If InpP < 48 And InpP <> 24 And InpP <> 8 Then InpP = 0
-        If InpP > 57 Then InpP = 0
-        If e.KeyChar = "0" And TextBoxNumero.TextLength = 0 Then InpP = 0
-        e.KeyChar = Chr(InpP)
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
+        If KeyAscii < 48 And KeyAscii <> 24 And KeyAscii <> 8 Then KeyAscii = 0
+        If KeyAscii > 57 Then KeyAscii = 0
+        If e.KeyChar = "0" And TextBoxNumero.TextLength = 0 Then KeyAscii = 0
+        e.KeyChar = Chr(KeyAscii)
     End Sub
     Private Sub ButtonTrasf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTrasf.Click
         ' Fields are stored in order. When a later field is empty, the earlier ones are already
