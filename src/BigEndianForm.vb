@@ -161,17 +161,17 @@ Public Class BigEndianForm
     ''' Splits the age into four 8-bit bytes. Bit j of byte i is bit 8*i + j of the value.
     ''' </summary>
     Private Sub CalcolaEtà()
-        Dim p(4, 8) As Integer
+        Dim Bit(4, 8) As Integer
         Dim x As Integer = TextBoxEtà.Text
         For i = 0 To 3
             For j = 0 To 7
                 ' For an Integer, Nothing is 0. Once the quotient reaches 0, every remaining bit
                 ' is 0.
                 If Not x = Nothing Then
-                    p(i, j) = x Mod 2
+                    Bit(i, j) = x Mod 2
                     x \= 2
                 Else
-                    p(i, j) = "0"
+                    Bit(i, j) = "0"
                 End If
             Next
         Next
@@ -179,28 +179,28 @@ Public Class BigEndianForm
         For i = 0 To 3
             x = 0
             For j = 0 To 7
-                x += 2 ^ j * p(i, j)
+                x += 2 ^ j * Bit(i, j)
             Next
             Slots(i) = x
         Next
     End Sub
     Private Sub CalcolaNumero()
-        Dim p(4, 8) As Integer
+        Dim Bit(4, 8) As Integer
         Dim x As Integer = TextBoxNumero.Text
         For i = 0 To 3
             For j = 0 To 7
                 If Not x = Nothing Then
-                    p(i, j) = x Mod 2
+                    Bit(i, j) = x Mod 2
                     x \= 2
                 Else
-                    p(i, j) = "0"
+                    Bit(i, j) = "0"
                 End If
             Next
         Next
         For i = 0 To 3
             x = 0
             For j = 0 To 7
-                x += 2 ^ j * p(i, j)
+                x += 2 ^ j * Bit(i, j)
             Next
             Counters(i) = x
         Next

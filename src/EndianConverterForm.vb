@@ -135,17 +135,17 @@ Public Class EndianConverterForm
 
     Private Sub CalcolaEtà()
         'Trasformazione numero intero Età in binario
-        Dim Ec As Integer, u As Integer, Bit(4, 8) As Integer
+        Dim valore As Integer, u As Integer, Bit(4, 8) As Integer
         ' The text is converted implicitly. The digit boxes take at most 9 digits, so the value
         ' stays inside the Integer range.
-        Ec = (TextBoxEtà.Text)
+        valore = (TextBoxEtà.Text)
         ' The loop splits the value into four bytes, lowest byte first: Bit(W, u) is bit u of byte
         ' W. Only indices 0 to 3 and 0 to 7 are used.
         For W As Integer = 0 To 3 Step 1
             For u = 0 To 7 Step 1
-                If Ec <> 0 Then
-                    Bit(W, u) = Ec Mod 2
-                    Ec = Ec \ 2
+                If valore <> 0 Then
+                    Bit(W, u) = valore Mod 2
+                    valore = valore \ 2
                 Else
                     Bit(W, u) = CInt("0")
                 End If
@@ -153,25 +153,25 @@ Public Class EndianConverterForm
         Next
         '    Passaggio da binario a big-endian Età
         For W As Integer = 0 To 3 Step 1
-            Ec = 0
+            valore = 0
             For u = 0 To 7
                 ' This rebuilds one byte from its bits. For example, bits 0,0,1,1,0,1,0,0 give
                 ' 4+8+32 = 44.
-                Ec = Ec + 2 ^ u * Bit(W, u)
+                valore = valore + 2 ^ u * Bit(W, u)
             Next
-            Slots(W) = Ec
+            Slots(W) = valore
         Next
     End Sub
 
     Private Sub CalcolaNumero()
         'Trasformazione numero intero Numero in binario
-        Dim Ec As Integer, u As Integer, Bit(4, 8) As Integer
-        Ec = (TextBoxNumero.Text)
+        Dim valore As Integer, u As Integer, Bit(4, 8) As Integer
+        valore = (TextBoxNumero.Text)
         For W As Integer = 0 To 3 Step 1
             For u = 0 To 7 Step 1
-                If Ec <> 0 Then
-                    Bit(W, u) = Ec Mod 2
-                    Ec = Ec \ 2
+                If valore <> 0 Then
+                    Bit(W, u) = valore Mod 2
+                    valore = valore \ 2
                 Else
                     Bit(W, u) = CInt("0")
                 End If
@@ -179,11 +179,11 @@ Public Class EndianConverterForm
         Next
         'Passaggio da binario a big-endian Numero
         For W As Integer = 0 To 3 Step 1
-            Ec = 0
+            valore = 0
             For u = 0 To 7
-                Ec = Ec + 2 ^ u * Bit(W, u)
+                valore = valore + 2 ^ u * Bit(W, u)
             Next
-            Counters(W) = Ec
+            Counters(W) = valore
         Next
     End Sub
 

@@ -122,18 +122,18 @@ Public Class TransferForm
         Next
     End Sub
     Private Sub CalcolaEtà()
-        Dim B(4, 8) As Integer
+        Dim Bit(4, 8) As Integer
         Dim valore As Integer
         valore = TextBoxEtà.Text
-        ' Byte i takes bits 8i..8i+7 of valore, least significant first, and B(i, j) is bit j of
+        ' Byte i takes bits 8i..8i+7 of valore, least significant first, and Bit(i, j) is bit j of
         ' byte i. For 300 the bytes are 44, 1, 0, 0.
         For i As Integer = 0 To 3 Step 1
             For j As Integer = 0 To 7 Step 1
                 If valore <> 0 Then
-                    B(i, j) = valore Mod 2
+                    Bit(i, j) = valore Mod 2
                     valore = valore \ 2
                 Else
-                    B(i, j) = "0"
+                    Bit(i, j) = "0"
                 End If
             Next
         Next
@@ -141,7 +141,7 @@ Public Class TransferForm
         For j As Integer = 0 To 3 Step 1
             valore = 0
             For i As Integer = 0 To 7 Step 1
-                valore += (2 ^ i) * B(j, i)
+                valore += (2 ^ i) * Bit(j, i)
             Next
             Slots(j) = valore
         Next
@@ -150,23 +150,23 @@ Public Class TransferForm
     ''' Same split as CalcolaEtà, into Counters, shown at offsets 16..19.
     ''' </summary>
     Private Sub CalcolaNumero()
-        Dim B(4, 8) As Integer
+        Dim Bit(4, 8) As Integer
         Dim valore As Integer
         valore = TextBoxNumero.Text
         For i As Integer = 0 To 3 Step 1
             For j As Integer = 0 To 7 Step 1
                 If valore <> 0 Then
-                    B(i, j) = valore Mod 2
+                    Bit(i, j) = valore Mod 2
                     valore = valore \ 2
                 Else
-                    B(i, j) = "0"
+                    Bit(i, j) = "0"
                 End If
             Next
         Next
         For j As Integer = 0 To 3 Step 1
             valore = 0
             For i As Integer = 0 To 7 Step 1
-                valore += (2 ^ i) * B(j, i)
+                valore += (2 ^ i) * Bit(j, i)
             Next
             Counters(j) = valore
         Next
