@@ -171,7 +171,7 @@ Public Class BigEndianForm
                     Bit(i, j) = x Mod 2
                     x \= 2
                 Else
-                    Bit(i, j) = "0"
+                    Bit(i, j) = 0
                 End If
             Next
         Next
@@ -193,7 +193,7 @@ Public Class BigEndianForm
                     Bit(i, j) = x Mod 2
                     x \= 2
                 Else
-                    Bit(i, j) = "0"
+                    Bit(i, j) = 0
                 End If
             Next
         Next

@@ -147,7 +147,7 @@ Public Class EndianConverterForm
                     Bit(W, u) = valore Mod 2
                     valore = valore \ 2
                 Else
-                    Bit(W, u) = CInt("0")
+                    Bit(W, u) = 0
                 End If
             Next
         Next
@@ -173,7 +173,7 @@ Public Class EndianConverterForm
                     Bit(W, u) = valore Mod 2
                     valore = valore \ 2
                 Else
-                    Bit(W, u) = CInt("0")
+                    Bit(W, u) = 0
                 End If
             Next
         Next

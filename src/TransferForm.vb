@@ -14,7 +14,7 @@ Public Class TransferForm
         ' The limit of 5 keeps name, space and surname inside the 12 bytes of three words. Only
         ' A-Z, a-z, 8 (backspace) and 24 pass, and any other key becomes Chr(0).
         If TextBoxNome.TextLength < 5 Then
-            KeyAscii = CShort(Asc(e.KeyChar))
+            KeyAscii = Asc(e.KeyChar)
             If KeyAscii < 65 And KeyAscii <> 24 And KeyAscii <> 8 Then
                 KeyAscii = 0
             ElseIf KeyAscii > 90 And KeyAscii < 97 Then
@@ -31,7 +31,7 @@ Public Class TransferForm
     Private Sub TextBoxCognome_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxCognome.KeyPress
         Dim KeyAscii As Short
         If TextBoxCognome.TextLength < 5 Then
-            KeyAscii = CShort(Asc(e.KeyChar))
+            KeyAscii = Asc(e.KeyChar)
             If KeyAscii < 65 And KeyAscii <> 24 And KeyAscii <> 8 Then
                 KeyAscii = 0
             ElseIf KeyAscii > 90 And KeyAscii < 97 Then
@@ -45,7 +45,7 @@ Public Class TransferForm
         End If
     End Sub
     Private Sub TextBoxEtà_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxEtà.KeyPress
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
         If KeyAscii < 48 And KeyAscii <> 24 And KeyAscii <> 8 Then
             KeyAscii = 0
         ElseIf KeyAscii > 57 Then
@@ -56,7 +56,7 @@ Public Class TransferForm
         e.KeyChar = Chr(KeyAscii)
     End Sub
     Private Sub TextBoxNumero_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxNumero.KeyPress
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
         If KeyAscii < 48 And KeyAscii <> 24 And KeyAscii <> 8 Then
             KeyAscii = 0
         ElseIf KeyAscii > 57 Then
@@ -133,7 +133,7 @@ Public Class TransferForm
                     Bit(i, j) = valore Mod 2
                     valore = valore \ 2
                 Else
-                    Bit(i, j) = "0"
+                    Bit(i, j) = 0
                 End If
             Next
         Next
@@ -159,7 +159,7 @@ Public Class TransferForm
                     Bit(i, j) = valore Mod 2
                     valore = valore \ 2
                 Else
-                    Bit(i, j) = "0"
+                    Bit(i, j) = 0
                 End If
             Next
         Next

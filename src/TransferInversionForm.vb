@@ -91,7 +91,7 @@ Public Class TransferInversionForm
                     TempBit(I, J) = TempInt Mod 2
                     TempInt = TempInt \ 2
                 Else
-                    TempBit(I, J) = "0"
+                    TempBit(I, J) = 0
                 End If
             Next
         Next
@@ -113,7 +113,7 @@ Public Class TransferInversionForm
                     TempBit(I, J) = TempInt Mod 2
                     TempInt = TempInt \ 2
                 Else
-                    TempBit(I, J) = "0"
+                    TempBit(I, J) = 0
                 End If
             Next
         Next
