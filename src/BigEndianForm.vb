@@ -108,35 +108,35 @@ Public Class BigEndianForm
             Case 11
                 LabelB11.Text = CharBuffer(num)
                 LabelL11.Text = CharBuffer(num)
-            ' Slots(0) is the least significant byte. Big-endian puts the most significant byte at
+            ' ByteEtà(0) is the least significant byte. Big-endian puts the most significant byte at
             ' the lowest address, and little-endian does the reverse. For age 300 = 256 + 44,
             ' big-endian shows 0, 0, 1, 44 in cells 12 to 15, while little-endian shows 44, 1, 0,
             ' 0.
             Case 12
-                LabelB12.Text = Slots(3)
-                LabelL12.Text = Slots(0)
+                LabelB12.Text = ByteEtà(3)
+                LabelL12.Text = ByteEtà(0)
             Case 13
-                LabelB13.Text = Slots(2)
-                LabelL13.Text = Slots(1)
+                LabelB13.Text = ByteEtà(2)
+                LabelL13.Text = ByteEtà(1)
             Case 14
-                LabelB14.Text = Slots(1)
-                LabelL14.Text = Slots(2)
+                LabelB14.Text = ByteEtà(1)
+                LabelL14.Text = ByteEtà(2)
             Case 15
-                LabelB15.Text = Slots(0)
-                LabelL15.Text = Slots(3)
+                LabelB15.Text = ByteEtà(0)
+                LabelL15.Text = ByteEtà(3)
             ' This uses the same byte order as cells 12 to 15, applied to the department number.
             Case 16
-                LabelB16.Text = Counters(3)
-                LabelL16.Text = Counters(0)
+                LabelB16.Text = ByteNumero(3)
+                LabelL16.Text = ByteNumero(0)
             Case 17
-                LabelB17.Text = Counters(2)
-                LabelL17.Text = Counters(1)
+                LabelB17.Text = ByteNumero(2)
+                LabelL17.Text = ByteNumero(1)
             Case 18
-                LabelB18.Text = Counters(1)
-                LabelL18.Text = Counters(2)
+                LabelB18.Text = ByteNumero(1)
+                LabelL18.Text = ByteNumero(2)
             Case 19
-                LabelB19.Text = Counters(0)
-                LabelL19.Text = Counters(3)
+                LabelB19.Text = ByteNumero(0)
+                LabelL19.Text = ByteNumero(3)
         End Select
 
     End Sub
@@ -175,13 +175,13 @@ Public Class BigEndianForm
                 End If
             Next
         Next
-        ' Reassembles each byte from its bits. For 300 this gives Slots = 44, 1, 0, 0.
+        ' Reassembles each byte from its bits. For 300 this gives ByteEtà = 44, 1, 0, 0.
         For i = 0 To 3
             x = 0
             For j = 0 To 7
                 x += 2 ^ j * Bit(i, j)
             Next
-            Slots(i) = x
+            ByteEtà(i) = x
         Next
     End Sub
     Private Sub CalcolaNumero()
@@ -202,7 +202,7 @@ Public Class BigEndianForm
             For j = 0 To 7
                 x += 2 ^ j * Bit(i, j)
             Next
-            Counters(i) = x
+            ByteNumero(i) = x
         Next
     End Sub
 

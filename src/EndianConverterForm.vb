@@ -159,7 +159,7 @@ Public Class EndianConverterForm
                 ' 4+8+32 = 44.
                 valore = valore + 2 ^ u * Bit(W, u)
             Next
-            Slots(W) = valore
+            ByteEtà(W) = valore
         Next
     End Sub
 
@@ -183,7 +183,7 @@ Public Class EndianConverterForm
             For u = 0 To 7
                 valore = valore + 2 ^ u * Bit(W, u)
             Next
-            Counters(W) = valore
+            ByteNumero(W) = valore
         Next
     End Sub
 
@@ -202,17 +202,17 @@ Public Class EndianConverterForm
         LabelB10.Text = CharBuffer(10)
         LabelB11.Text = CharBuffer(11)
 
-        ' Slots(0) holds the lowest byte, so Slots(3) goes at address 12 to put the most
+        ' ByteEtà(0) holds the lowest byte, so ByteEtà(3) goes at address 12 to put the most
         ' significant byte first. For example, age 300 shows as 0, 0, 1, 44 in cells 12 to 15.
-        LabelB12.Text = Slots(3)
-        LabelB13.Text = Slots(2)
-        LabelB14.Text = Slots(1)
-        LabelB15.Text = Slots(0)
+        LabelB12.Text = ByteEtà(3)
+        LabelB13.Text = ByteEtà(2)
+        LabelB14.Text = ByteEtà(1)
+        LabelB15.Text = ByteEtà(0)
 
-        LabelB16.Text = Counters(3)
-        LabelB17.Text = Counters(2)
-        LabelB18.Text = Counters(1)
-        LabelB19.Text = Counters(0)
+        LabelB16.Text = ByteNumero(3)
+        LabelB17.Text = ByteNumero(2)
+        LabelB18.Text = ByteNumero(1)
+        LabelB19.Text = ByteNumero(0)
     End Sub
     
     Private Sub ButtonTrasferimento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTrasf.Click

@@ -137,17 +137,17 @@ Public Class TransferForm
                 End If
             Next
         Next
-        ' Rebuilds each byte from its bits, so Slots(0) ends up as the least significant byte.
+        ' Rebuilds each byte from its bits, so ByteEtà(0) ends up as the least significant byte.
         For j As Integer = 0 To 3 Step 1
             valore = 0
             For i As Integer = 0 To 7 Step 1
                 valore += (2 ^ i) * Bit(j, i)
             Next
-            Slots(j) = valore
+            ByteEtà(j) = valore
         Next
     End Sub
     ''' <summary>
-    ''' Same split as CalcolaEtà, into Counters, shown at offsets 16..19.
+    ''' Same split as CalcolaEtà, into ByteNumero, shown at offsets 16..19.
     ''' </summary>
     Private Sub CalcolaNumero()
         Dim Bit(4, 8) As Integer
@@ -168,7 +168,7 @@ Public Class TransferForm
             For i As Integer = 0 To 7 Step 1
                 valore += (2 ^ i) * Bit(j, i)
             Next
-            Counters(j) = valore
+            ByteNumero(j) = valore
         Next
     End Sub
     Private Sub VisualizzaBigEndian()
@@ -184,16 +184,16 @@ Public Class TransferForm
         LabelB9.Text = CharBuffer(9)
         LabelB10.Text = CharBuffer(10)
         LabelB11.Text = CharBuffer(11)
-        ' Slots(3) holds the most significant byte, so it goes to the lowest address of the word
+        ' ByteEtà(3) holds the most significant byte, so it goes to the lowest address of the word
         ' (offset 12). This is big-endian order.
-        LabelB12.Text = Slots(3)
-        LabelB13.Text = Slots(2)
-        LabelB14.Text = Slots(1)
-        LabelB15.Text = Slots(0)
-        LabelB16.Text = Counters(3)
-        LabelB17.Text = Counters(2)
-        LabelB18.Text = Counters(1)
-        LabelB19.Text = Counters(0)
+        LabelB12.Text = ByteEtà(3)
+        LabelB13.Text = ByteEtà(2)
+        LabelB14.Text = ByteEtà(1)
+        LabelB15.Text = ByteEtà(0)
+        LabelB16.Text = ByteNumero(3)
+        LabelB17.Text = ByteNumero(2)
+        LabelB18.Text = ByteNumero(1)
+        LabelB19.Text = ByteNumero(0)
     End Sub
     Private Sub ButtonTrasf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTrasf.Click
         ' Re-enables input; the old values stay on screen until the next run.

@@ -100,8 +100,8 @@ Public Class TransferInversionForm
             For J = 0 To 7
                 TempInt = TempInt + (2 ^ J) * TempBit(I, J)
             Next
-            ' Slots(0) is the low byte: 300 gives 44, 1, 0, 0.
-            Slots(I) = TempInt
+            ' ByteEtà(0) is the low byte: 300 gives 44, 1, 0, 0.
+            ByteEtà(I) = TempInt
         Next
     End Sub
     Private Sub CalcolaNumero()
@@ -122,15 +122,15 @@ Public Class TransferInversionForm
             For J = 0 To 7
                 TempInt = TempInt + (2 ^ J) * TempBit(I, J)
             Next
-            Counters(I) = TempInt
+            ByteNumero(I) = TempInt
         Next
     End Sub
     Private Sub VisualizzaTrasferimento()
-        ' Character n goes to address n: CharBuffer(0) goes to LabelB3, at address 0. Slots(0) and
-        ' Counters(0) are low bytes and go to addresses 15 and 19, which is the big-endian order.
+        ' Character n goes to address n: CharBuffer(0) goes to LabelB3, at address 0. ByteEtà(0) and
+        ' ByteNumero(0) are low bytes and go to addresses 15 and 19, which is the big-endian order.
         LabelB0.Text = CharBuffer(3) : LabelB1.Text = CharBuffer(2) : LabelB2.Text = CharBuffer(1) : LabelB3.Text = CharBuffer(0) : LabelB4.Text = CharBuffer(7) : LabelB5.Text = CharBuffer(6) : LabelB6.Text = CharBuffer(5) : LabelB7.Text = CharBuffer(4) : LabelB8.Text = CharBuffer(11) : LabelB9.Text = CharBuffer(10) : LabelB10.Text = CharBuffer(9) : LabelB11.Text = CharBuffer(8)
-        LabelB12.Text = Slots(0) : LabelB13.Text = Slots(1) : LabelB14.Text = Slots(2) : LabelB15.Text = Slots(3)
-        LabelB16.Text = Counters(0) : LabelB17.Text = Counters(1) : LabelB18.Text = Counters(2) : LabelB19.Text = Counters(3)
+        LabelB12.Text = ByteEtà(0) : LabelB13.Text = ByteEtà(1) : LabelB14.Text = ByteEtà(2) : LabelB15.Text = ByteEtà(3)
+        LabelB16.Text = ByteNumero(0) : LabelB17.Text = ByteNumero(1) : LabelB18.Text = ByteNumero(2) : LabelB19.Text = ByteNumero(3)
     End Sub
     Private Sub ButtonInversione_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInv.Click
         ButtonTrasf.Enabled = True : ButtonInv.Enabled = False : TextBoxNome.Enabled = True : TextBoxCognome.Enabled = True : TextBoxEtà.Enabled = True : TextBoxNumero.Enabled = True

@@ -4,8 +4,8 @@ Module Variabili
     ''' Upper bound 11 gives twelve elements, indices 0 through 11.
     ''' </summary>
     Public CharBuffer(11) As Char
-    Public Slots(3) As Integer
-    Public Counters(3) As Integer
+    Public ByteEtà(3) As Integer
+    Public ByteNumero(3) As Integer
     Public num As Integer = -1
 
     Structure Record
