@@ -57,11 +57,11 @@ Partial Class BigEndianForm
         Me.LabelL0 = New System.Windows.Forms.Label()
         Me.LabelBigEndian = New System.Windows.Forms.Label()
         Me.LabelLittleEndian = New System.Windows.Forms.Label()
-        Me.Digit0Label = New System.Windows.Forms.Label()
-        Me.Digit4Label = New System.Windows.Forms.Label()
-        Me.Digit8Label = New System.Windows.Forms.Label()
-        Me.Digit12Label = New System.Windows.Forms.Label()
-        Me.Digit16Label = New System.Windows.Forms.Label()
+        Me.PositionLabel0 = New System.Windows.Forms.Label()
+        Me.PositionLabel4 = New System.Windows.Forms.Label()
+        Me.PositionLabel8 = New System.Windows.Forms.Label()
+        Me.PositionLabel12 = New System.Windows.Forms.Label()
+        Me.PositionLabel16 = New System.Windows.Forms.Label()
         Me.LabelIndirizzo = New System.Windows.Forms.Label()
         Me.LabelB11 = New System.Windows.Forms.Label()
         Me.LabelB3 = New System.Windows.Forms.Label()
@@ -447,65 +447,65 @@ Partial Class BigEndianForm
         Me.LabelLittleEndian.TabIndex = 13
         Me.LabelLittleEndian.Text = "Little-endian"
         '
-        'Digit0Label
+        'PositionLabel0
         '
-        Me.Digit0Label.AutoSize = True
-        Me.Digit0Label.BackColor = System.Drawing.Color.Transparent
-        Me.Digit0Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit0Label.ForeColor = System.Drawing.Color.Black
-        Me.Digit0Label.Location = New System.Drawing.Point(510, 54)
-        Me.Digit0Label.Name = "Digit0Label"
-        Me.Digit0Label.Size = New System.Drawing.Size(14, 13)
-        Me.Digit0Label.TabIndex = 14
-        Me.Digit0Label.Text = "0"
+        Me.PositionLabel0.AutoSize = True
+        Me.PositionLabel0.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel0.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel0.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel0.Location = New System.Drawing.Point(510, 54)
+        Me.PositionLabel0.Name = "PositionLabel0"
+        Me.PositionLabel0.Size = New System.Drawing.Size(14, 13)
+        Me.PositionLabel0.TabIndex = 14
+        Me.PositionLabel0.Text = "0"
         '
-        'Digit4Label
+        'PositionLabel4
         '
-        Me.Digit4Label.AutoSize = True
-        Me.Digit4Label.BackColor = System.Drawing.Color.Transparent
-        Me.Digit4Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit4Label.ForeColor = System.Drawing.Color.Black
-        Me.Digit4Label.Location = New System.Drawing.Point(510, 93)
-        Me.Digit4Label.Name = "Digit4Label"
-        Me.Digit4Label.Size = New System.Drawing.Size(14, 13)
-        Me.Digit4Label.TabIndex = 15
-        Me.Digit4Label.Text = "4"
+        Me.PositionLabel4.AutoSize = True
+        Me.PositionLabel4.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel4.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel4.Location = New System.Drawing.Point(510, 93)
+        Me.PositionLabel4.Name = "PositionLabel4"
+        Me.PositionLabel4.Size = New System.Drawing.Size(14, 13)
+        Me.PositionLabel4.TabIndex = 15
+        Me.PositionLabel4.Text = "4"
         '
-        'Digit8Label
+        'PositionLabel8
         '
-        Me.Digit8Label.AutoSize = True
-        Me.Digit8Label.BackColor = System.Drawing.Color.Transparent
-        Me.Digit8Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit8Label.ForeColor = System.Drawing.Color.Black
-        Me.Digit8Label.Location = New System.Drawing.Point(510, 129)
-        Me.Digit8Label.Name = "Digit8Label"
-        Me.Digit8Label.Size = New System.Drawing.Size(14, 13)
-        Me.Digit8Label.TabIndex = 16
-        Me.Digit8Label.Text = "8"
+        Me.PositionLabel8.AutoSize = True
+        Me.PositionLabel8.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel8.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel8.Location = New System.Drawing.Point(510, 129)
+        Me.PositionLabel8.Name = "PositionLabel8"
+        Me.PositionLabel8.Size = New System.Drawing.Size(14, 13)
+        Me.PositionLabel8.TabIndex = 16
+        Me.PositionLabel8.Text = "8"
         '
-        'Digit12Label
+        'PositionLabel12
         '
-        Me.Digit12Label.AutoSize = True
-        Me.Digit12Label.BackColor = System.Drawing.Color.Transparent
-        Me.Digit12Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit12Label.ForeColor = System.Drawing.Color.Black
-        Me.Digit12Label.Location = New System.Drawing.Point(510, 168)
-        Me.Digit12Label.Name = "Digit12Label"
-        Me.Digit12Label.Size = New System.Drawing.Size(21, 13)
-        Me.Digit12Label.TabIndex = 17
-        Me.Digit12Label.Text = "12"
+        Me.PositionLabel12.AutoSize = True
+        Me.PositionLabel12.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel12.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel12.Location = New System.Drawing.Point(510, 168)
+        Me.PositionLabel12.Name = "PositionLabel12"
+        Me.PositionLabel12.Size = New System.Drawing.Size(21, 13)
+        Me.PositionLabel12.TabIndex = 17
+        Me.PositionLabel12.Text = "12"
         '
-        'Digit16Label
+        'PositionLabel16
         '
-        Me.Digit16Label.AutoSize = True
-        Me.Digit16Label.BackColor = System.Drawing.Color.Transparent
-        Me.Digit16Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit16Label.ForeColor = System.Drawing.Color.Black
-        Me.Digit16Label.Location = New System.Drawing.Point(510, 206)
-        Me.Digit16Label.Name = "Digit16Label"
-        Me.Digit16Label.Size = New System.Drawing.Size(21, 13)
-        Me.Digit16Label.TabIndex = 18
-        Me.Digit16Label.Text = "16"
+        Me.PositionLabel16.AutoSize = True
+        Me.PositionLabel16.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel16.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel16.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel16.Location = New System.Drawing.Point(510, 206)
+        Me.PositionLabel16.Name = "PositionLabel16"
+        Me.PositionLabel16.Size = New System.Drawing.Size(21, 13)
+        Me.PositionLabel16.TabIndex = 18
+        Me.PositionLabel16.Text = "16"
         '
         'LabelIndirizzo
         '
@@ -790,12 +790,12 @@ Partial Class BigEndianForm
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.TableLayoutPanel1)
-        Me.Controls.Add(Me.Digit8Label)
-        Me.Controls.Add(Me.Digit4Label)
+        Me.Controls.Add(Me.PositionLabel8)
+        Me.Controls.Add(Me.PositionLabel4)
         Me.Controls.Add(Me.LabelIndirizzo)
-        Me.Controls.Add(Me.Digit0Label)
-        Me.Controls.Add(Me.Digit16Label)
-        Me.Controls.Add(Me.Digit12Label)
+        Me.Controls.Add(Me.PositionLabel0)
+        Me.Controls.Add(Me.PositionLabel16)
+        Me.Controls.Add(Me.PositionLabel12)
         Me.Controls.Add(Me.LabelLittleEndian)
         Me.Controls.Add(Me.LabelBigEndian)
         Me.Controls.Add(Me.TableLayoutPanel2)
@@ -840,11 +840,11 @@ Partial Class BigEndianForm
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents LabelBigEndian As System.Windows.Forms.Label
     Friend WithEvents LabelLittleEndian As System.Windows.Forms.Label
-    Friend WithEvents Digit0Label As System.Windows.Forms.Label
-    Friend WithEvents Digit4Label As System.Windows.Forms.Label
-    Friend WithEvents Digit8Label As System.Windows.Forms.Label
-    Friend WithEvents Digit12Label As System.Windows.Forms.Label
-    Friend WithEvents Digit16Label As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel0 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel4 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel8 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel12 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel16 As System.Windows.Forms.Label
     Friend WithEvents LabelIndirizzo As System.Windows.Forms.Label
     Friend WithEvents LabelL0 As System.Windows.Forms.Label
     Friend WithEvents LabelL2 As System.Windows.Forms.Label

@@ -46,12 +46,12 @@ Partial Class TransferForm
         Me.LabelB0 = New System.Windows.Forms.Label()
         Me.LabelB3 = New System.Windows.Forms.Label()
         Me.LabelB11 = New System.Windows.Forms.Label()
-        Me.BitIndex8Label = New System.Windows.Forms.Label()
-        Me.BitIndex4Label = New System.Windows.Forms.Label()
+        Me.PositionLabel8 = New System.Windows.Forms.Label()
+        Me.PositionLabel4 = New System.Windows.Forms.Label()
         Me.LabelIndirizzo = New System.Windows.Forms.Label()
-        Me.BitIndex0Label = New System.Windows.Forms.Label()
-        Me.BitIndex16Label = New System.Windows.Forms.Label()
-        Me.BitIndex12Label = New System.Windows.Forms.Label()
+        Me.PositionLabel0 = New System.Windows.Forms.Label()
+        Me.PositionLabel16 = New System.Windows.Forms.Label()
+        Me.PositionLabel12 = New System.Windows.Forms.Label()
         Me.LabelTrasf = New System.Windows.Forms.Label()
         Me.LabelBigEndian = New System.Windows.Forms.Label()
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
@@ -335,29 +335,29 @@ Partial Class TransferForm
         Me.LabelB11.Size = New System.Drawing.Size(0, 13)
         Me.LabelB11.TabIndex = 23
         '
-        'BitIndex8Label
+        'PositionLabel8
         '
-        Me.BitIndex8Label.AutoSize = True
-        Me.BitIndex8Label.BackColor = System.Drawing.Color.Transparent
-        Me.BitIndex8Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BitIndex8Label.ForeColor = System.Drawing.Color.Black
-        Me.BitIndex8Label.Location = New System.Drawing.Point(509, 129)
-        Me.BitIndex8Label.Name = "BitIndex8Label"
-        Me.BitIndex8Label.Size = New System.Drawing.Size(14, 13)
-        Me.BitIndex8Label.TabIndex = 51
-        Me.BitIndex8Label.Text = "8"
+        Me.PositionLabel8.AutoSize = True
+        Me.PositionLabel8.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel8.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel8.Location = New System.Drawing.Point(509, 129)
+        Me.PositionLabel8.Name = "PositionLabel8"
+        Me.PositionLabel8.Size = New System.Drawing.Size(14, 13)
+        Me.PositionLabel8.TabIndex = 51
+        Me.PositionLabel8.Text = "8"
         '
-        'BitIndex4Label
+        'PositionLabel4
         '
-        Me.BitIndex4Label.AutoSize = True
-        Me.BitIndex4Label.BackColor = System.Drawing.Color.Transparent
-        Me.BitIndex4Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BitIndex4Label.ForeColor = System.Drawing.Color.Black
-        Me.BitIndex4Label.Location = New System.Drawing.Point(509, 93)
-        Me.BitIndex4Label.Name = "BitIndex4Label"
-        Me.BitIndex4Label.Size = New System.Drawing.Size(14, 13)
-        Me.BitIndex4Label.TabIndex = 50
-        Me.BitIndex4Label.Text = "4"
+        Me.PositionLabel4.AutoSize = True
+        Me.PositionLabel4.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel4.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel4.Location = New System.Drawing.Point(509, 93)
+        Me.PositionLabel4.Name = "PositionLabel4"
+        Me.PositionLabel4.Size = New System.Drawing.Size(14, 13)
+        Me.PositionLabel4.TabIndex = 50
+        Me.PositionLabel4.Text = "4"
         '
         'LabelIndirizzo
         '
@@ -371,41 +371,41 @@ Partial Class TransferForm
         Me.LabelIndirizzo.TabIndex = 54
         Me.LabelIndirizzo.Text = "Indirizzo"
         '
-        'BitIndex0Label
+        'PositionLabel0
         '
-        Me.BitIndex0Label.AutoSize = True
-        Me.BitIndex0Label.BackColor = System.Drawing.Color.Transparent
-        Me.BitIndex0Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BitIndex0Label.ForeColor = System.Drawing.Color.Black
-        Me.BitIndex0Label.Location = New System.Drawing.Point(509, 54)
-        Me.BitIndex0Label.Name = "BitIndex0Label"
-        Me.BitIndex0Label.Size = New System.Drawing.Size(14, 13)
-        Me.BitIndex0Label.TabIndex = 49
-        Me.BitIndex0Label.Text = "0"
+        Me.PositionLabel0.AutoSize = True
+        Me.PositionLabel0.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel0.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel0.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel0.Location = New System.Drawing.Point(509, 54)
+        Me.PositionLabel0.Name = "PositionLabel0"
+        Me.PositionLabel0.Size = New System.Drawing.Size(14, 13)
+        Me.PositionLabel0.TabIndex = 49
+        Me.PositionLabel0.Text = "0"
         '
-        'BitIndex16Label
+        'PositionLabel16
         '
-        Me.BitIndex16Label.AutoSize = True
-        Me.BitIndex16Label.BackColor = System.Drawing.Color.Transparent
-        Me.BitIndex16Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BitIndex16Label.ForeColor = System.Drawing.Color.Black
-        Me.BitIndex16Label.Location = New System.Drawing.Point(509, 206)
-        Me.BitIndex16Label.Name = "BitIndex16Label"
-        Me.BitIndex16Label.Size = New System.Drawing.Size(21, 13)
-        Me.BitIndex16Label.TabIndex = 53
-        Me.BitIndex16Label.Text = "16"
+        Me.PositionLabel16.AutoSize = True
+        Me.PositionLabel16.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel16.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel16.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel16.Location = New System.Drawing.Point(509, 206)
+        Me.PositionLabel16.Name = "PositionLabel16"
+        Me.PositionLabel16.Size = New System.Drawing.Size(21, 13)
+        Me.PositionLabel16.TabIndex = 53
+        Me.PositionLabel16.Text = "16"
         '
-        'BitIndex12Label
+        'PositionLabel12
         '
-        Me.BitIndex12Label.AutoSize = True
-        Me.BitIndex12Label.BackColor = System.Drawing.Color.Transparent
-        Me.BitIndex12Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BitIndex12Label.ForeColor = System.Drawing.Color.Black
-        Me.BitIndex12Label.Location = New System.Drawing.Point(509, 168)
-        Me.BitIndex12Label.Name = "BitIndex12Label"
-        Me.BitIndex12Label.Size = New System.Drawing.Size(21, 13)
-        Me.BitIndex12Label.TabIndex = 52
-        Me.BitIndex12Label.Text = "12"
+        Me.PositionLabel12.AutoSize = True
+        Me.PositionLabel12.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel12.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel12.Location = New System.Drawing.Point(509, 168)
+        Me.PositionLabel12.Name = "PositionLabel12"
+        Me.PositionLabel12.Size = New System.Drawing.Size(21, 13)
+        Me.PositionLabel12.TabIndex = 52
+        Me.PositionLabel12.Text = "12"
         '
         'LabelTrasf
         '
@@ -795,12 +795,12 @@ Partial Class TransferForm
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.TableLayoutPanel1)
-        Me.Controls.Add(Me.BitIndex8Label)
-        Me.Controls.Add(Me.BitIndex4Label)
+        Me.Controls.Add(Me.PositionLabel8)
+        Me.Controls.Add(Me.PositionLabel4)
         Me.Controls.Add(Me.LabelIndirizzo)
-        Me.Controls.Add(Me.BitIndex0Label)
-        Me.Controls.Add(Me.BitIndex16Label)
-        Me.Controls.Add(Me.BitIndex12Label)
+        Me.Controls.Add(Me.PositionLabel0)
+        Me.Controls.Add(Me.PositionLabel16)
+        Me.Controls.Add(Me.PositionLabel12)
         Me.Controls.Add(Me.LabelTrasf)
         Me.Controls.Add(Me.LabelBigEndian)
         Me.Controls.Add(Me.TableLayoutPanel2)
@@ -854,12 +854,12 @@ Partial Class TransferForm
     Friend WithEvents LabelB0 As System.Windows.Forms.Label
     Friend WithEvents LabelB3 As System.Windows.Forms.Label
     Friend WithEvents LabelB11 As System.Windows.Forms.Label
-    Friend WithEvents BitIndex8Label As System.Windows.Forms.Label
-    Friend WithEvents BitIndex4Label As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel8 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel4 As System.Windows.Forms.Label
     Friend WithEvents LabelIndirizzo As System.Windows.Forms.Label
-    Friend WithEvents BitIndex0Label As System.Windows.Forms.Label
-    Friend WithEvents BitIndex16Label As System.Windows.Forms.Label
-    Friend WithEvents BitIndex12Label As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel0 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel16 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel12 As System.Windows.Forms.Label
     Friend WithEvents LabelTrasf As System.Windows.Forms.Label
     Friend WithEvents LabelBigEndian As System.Windows.Forms.Label
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel

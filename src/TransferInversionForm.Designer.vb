@@ -46,12 +46,12 @@ Partial Class TransferInversionForm
         Me.LabelB0 = New System.Windows.Forms.Label()
         Me.LabelB3 = New System.Windows.Forms.Label()
         Me.LabelB11 = New System.Windows.Forms.Label()
-        Me.DigitLabel8 = New System.Windows.Forms.Label()
-        Me.DigitLabel4 = New System.Windows.Forms.Label()
+        Me.PositionLabel8 = New System.Windows.Forms.Label()
+        Me.PositionLabel4 = New System.Windows.Forms.Label()
         Me.LabelIndirizzo = New System.Windows.Forms.Label()
-        Me.DigitLabel0 = New System.Windows.Forms.Label()
-        Me.DigitLabel16 = New System.Windows.Forms.Label()
-        Me.DigitLabel12 = New System.Windows.Forms.Label()
+        Me.PositionLabel0 = New System.Windows.Forms.Label()
+        Me.PositionLabel16 = New System.Windows.Forms.Label()
+        Me.PositionLabel12 = New System.Windows.Forms.Label()
         Me.LabelTraInv = New System.Windows.Forms.Label()
         Me.LabelTrasf = New System.Windows.Forms.Label()
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
@@ -335,29 +335,29 @@ Partial Class TransferInversionForm
         Me.LabelB11.Size = New System.Drawing.Size(0, 13)
         Me.LabelB11.TabIndex = 23
         '
-        'DigitLabel8
+        'PositionLabel8
         '
-        Me.DigitLabel8.AutoSize = True
-        Me.DigitLabel8.BackColor = System.Drawing.Color.Transparent
-        Me.DigitLabel8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DigitLabel8.ForeColor = System.Drawing.Color.Black
-        Me.DigitLabel8.Location = New System.Drawing.Point(510, 128)
-        Me.DigitLabel8.Name = "DigitLabel8"
-        Me.DigitLabel8.Size = New System.Drawing.Size(14, 13)
-        Me.DigitLabel8.TabIndex = 76
-        Me.DigitLabel8.Text = "8"
+        Me.PositionLabel8.AutoSize = True
+        Me.PositionLabel8.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel8.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel8.Location = New System.Drawing.Point(510, 128)
+        Me.PositionLabel8.Name = "PositionLabel8"
+        Me.PositionLabel8.Size = New System.Drawing.Size(14, 13)
+        Me.PositionLabel8.TabIndex = 76
+        Me.PositionLabel8.Text = "8"
         '
-        'DigitLabel4
+        'PositionLabel4
         '
-        Me.DigitLabel4.AutoSize = True
-        Me.DigitLabel4.BackColor = System.Drawing.Color.Transparent
-        Me.DigitLabel4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DigitLabel4.ForeColor = System.Drawing.Color.Black
-        Me.DigitLabel4.Location = New System.Drawing.Point(510, 92)
-        Me.DigitLabel4.Name = "DigitLabel4"
-        Me.DigitLabel4.Size = New System.Drawing.Size(14, 13)
-        Me.DigitLabel4.TabIndex = 75
-        Me.DigitLabel4.Text = "4"
+        Me.PositionLabel4.AutoSize = True
+        Me.PositionLabel4.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel4.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel4.Location = New System.Drawing.Point(510, 92)
+        Me.PositionLabel4.Name = "PositionLabel4"
+        Me.PositionLabel4.Size = New System.Drawing.Size(14, 13)
+        Me.PositionLabel4.TabIndex = 75
+        Me.PositionLabel4.Text = "4"
         '
         'LabelIndirizzo
         '
@@ -371,41 +371,41 @@ Partial Class TransferInversionForm
         Me.LabelIndirizzo.TabIndex = 79
         Me.LabelIndirizzo.Text = "Indirizzo"
         '
-        'DigitLabel0
+        'PositionLabel0
         '
-        Me.DigitLabel0.AutoSize = True
-        Me.DigitLabel0.BackColor = System.Drawing.Color.Transparent
-        Me.DigitLabel0.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DigitLabel0.ForeColor = System.Drawing.Color.Black
-        Me.DigitLabel0.Location = New System.Drawing.Point(510, 53)
-        Me.DigitLabel0.Name = "DigitLabel0"
-        Me.DigitLabel0.Size = New System.Drawing.Size(14, 13)
-        Me.DigitLabel0.TabIndex = 74
-        Me.DigitLabel0.Text = "0"
+        Me.PositionLabel0.AutoSize = True
+        Me.PositionLabel0.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel0.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel0.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel0.Location = New System.Drawing.Point(510, 53)
+        Me.PositionLabel0.Name = "PositionLabel0"
+        Me.PositionLabel0.Size = New System.Drawing.Size(14, 13)
+        Me.PositionLabel0.TabIndex = 74
+        Me.PositionLabel0.Text = "0"
         '
-        'DigitLabel16
+        'PositionLabel16
         '
-        Me.DigitLabel16.AutoSize = True
-        Me.DigitLabel16.BackColor = System.Drawing.Color.Transparent
-        Me.DigitLabel16.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DigitLabel16.ForeColor = System.Drawing.Color.Black
-        Me.DigitLabel16.Location = New System.Drawing.Point(510, 205)
-        Me.DigitLabel16.Name = "DigitLabel16"
-        Me.DigitLabel16.Size = New System.Drawing.Size(21, 13)
-        Me.DigitLabel16.TabIndex = 78
-        Me.DigitLabel16.Text = "16"
+        Me.PositionLabel16.AutoSize = True
+        Me.PositionLabel16.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel16.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel16.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel16.Location = New System.Drawing.Point(510, 205)
+        Me.PositionLabel16.Name = "PositionLabel16"
+        Me.PositionLabel16.Size = New System.Drawing.Size(21, 13)
+        Me.PositionLabel16.TabIndex = 78
+        Me.PositionLabel16.Text = "16"
         '
-        'DigitLabel12
+        'PositionLabel12
         '
-        Me.DigitLabel12.AutoSize = True
-        Me.DigitLabel12.BackColor = System.Drawing.Color.Transparent
-        Me.DigitLabel12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DigitLabel12.ForeColor = System.Drawing.Color.Black
-        Me.DigitLabel12.Location = New System.Drawing.Point(510, 167)
-        Me.DigitLabel12.Name = "DigitLabel12"
-        Me.DigitLabel12.Size = New System.Drawing.Size(21, 13)
-        Me.DigitLabel12.TabIndex = 77
-        Me.DigitLabel12.Text = "12"
+        Me.PositionLabel12.AutoSize = True
+        Me.PositionLabel12.BackColor = System.Drawing.Color.Transparent
+        Me.PositionLabel12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PositionLabel12.ForeColor = System.Drawing.Color.Black
+        Me.PositionLabel12.Location = New System.Drawing.Point(510, 167)
+        Me.PositionLabel12.Name = "PositionLabel12"
+        Me.PositionLabel12.Size = New System.Drawing.Size(21, 13)
+        Me.PositionLabel12.TabIndex = 77
+        Me.PositionLabel12.Text = "12"
         '
         'LabelTraInv
         '
@@ -795,12 +795,12 @@ Partial Class TransferInversionForm
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.TableLayoutPanel1)
-        Me.Controls.Add(Me.DigitLabel8)
-        Me.Controls.Add(Me.DigitLabel4)
+        Me.Controls.Add(Me.PositionLabel8)
+        Me.Controls.Add(Me.PositionLabel4)
         Me.Controls.Add(Me.LabelIndirizzo)
-        Me.Controls.Add(Me.DigitLabel0)
-        Me.Controls.Add(Me.DigitLabel16)
-        Me.Controls.Add(Me.DigitLabel12)
+        Me.Controls.Add(Me.PositionLabel0)
+        Me.Controls.Add(Me.PositionLabel16)
+        Me.Controls.Add(Me.PositionLabel12)
         Me.Controls.Add(Me.LabelTraInv)
         Me.Controls.Add(Me.LabelTrasf)
         Me.Controls.Add(Me.TableLayoutPanel2)
@@ -854,12 +854,12 @@ Partial Class TransferInversionForm
     Friend WithEvents LabelB0 As System.Windows.Forms.Label
     Friend WithEvents LabelB3 As System.Windows.Forms.Label
     Friend WithEvents LabelB11 As System.Windows.Forms.Label
-    Friend WithEvents DigitLabel8 As System.Windows.Forms.Label
-    Friend WithEvents DigitLabel4 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel8 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel4 As System.Windows.Forms.Label
     Friend WithEvents LabelIndirizzo As System.Windows.Forms.Label
-    Friend WithEvents DigitLabel0 As System.Windows.Forms.Label
-    Friend WithEvents DigitLabel16 As System.Windows.Forms.Label
-    Friend WithEvents DigitLabel12 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel0 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel16 As System.Windows.Forms.Label
+    Friend WithEvents PositionLabel12 As System.Windows.Forms.Label
     Friend WithEvents LabelTraInv As System.Windows.Forms.Label
     Friend WithEvents LabelTrasf As System.Windows.Forms.Label
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
